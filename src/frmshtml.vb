@@ -19,7 +19,6 @@ Public Class frmshtml
     ''' an empty box still yields an include whose path is two spaces.
     ''' </summary>
     Private Sub cmdGen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGen.Click
-        Dim out As String = ""
         Dim header As String = txtheader.Text
         Dim side As String = txtside.Text
         Dim main as String = txtmain.Text

@@ -21,7 +21,7 @@ Public Class frmshtml
     Private Sub cmdGen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGen.Click
         Dim header As String = txtheader.Text
         Dim side As String = txtside.Text
-        Dim main as String = txtmain.Text
+        Dim main As String = txtmain.Text
         ' Chr(34) inserts a double quote. This step assigns rather than appends, so each click
         ' replaces earlier output.
         txtout.Text = "<html><head></head><body><table width= " & Chr(34) & " 900 " & Chr(34) & " border= " & Chr(34) & " 0 " & Chr(34) & " >" + _
